@@ -48,7 +48,7 @@ Partial Class Form3
         Me.DataGridView1.Location = New System.Drawing.Point(0, 0)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ReadOnly = True
-        Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.RowHeadersVisible = True
         Me.DataGridView1.Size = New System.Drawing.Size(551, 375)
         Me.DataGridView1.TabIndex = 0
         '
