@@ -55,5 +55,7 @@ Public Class Form3
     End Sub
 
     Private Sub DataGridView1_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView1.ColumnHeaderMouseClick
+        ' Sorting makes the rows anew, without their numbers.
+        Form3DataGridView1Reform()
     End Sub
 End Class
