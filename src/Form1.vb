@@ -16,17 +16,25 @@ Public Class Form1
         If Form3.workTable Is Nothing Then
             Form3.workTable = New DataTable()
         End If
-        Using parser As New FileIO.TextFieldParser(fileName)
-            parser.SetDelimiters(",")
-            If Not parser.EndOfData Then
-                For Each name As String In parser.ReadFields()
-                    Form3.workTable.Columns.Add(name)
-                Next
-            End If
-            While Not parser.EndOfData
-                Form3.workTable.Rows.Add(parser.ReadFields())
-            End While
-        End Using
+        Try
+            Using parser As New FileIO.TextFieldParser(fileName)
+                parser.SetDelimiters(",")
+                If Not parser.EndOfData Then
+                    For Each name As String In parser.ReadFields()
+                        Form3.workTable.Columns.Add(name)
+                    Next
+                End If
+                While Not parser.EndOfData
+                    Form3.workTable.Rows.Add(parser.ReadFields())
+                End While
+            End Using
+        Catch ex As Exception
+            ' A row longer than the first line, a repeated column name or an unreadable file:
+            ' drop what was read so the next file starts afresh, and say why.
+            Form3.workTable.Reset()
+            MessageBox.Show(Me, ex.Message, Text)
+            Return
+        End Try
         ' Joined before showing: under Mono a child that joins only in its Load fails when it is closed.
         Form3.MdiParent = Me
         Form3.Show()
